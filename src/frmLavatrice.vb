@@ -364,6 +364,9 @@ Public Class FrmLavatrice
         SetTermostato = 60
         txtTempTermostato.Text = SetTermostato
 
+        ' Load runs inside Show and never returns, and Mono maps the window only after Load; hiding
+        ' it first lets this Show map it.
+        Me.Hide()
         Me.Show()
 
         With IndicatoreAcqua
