@@ -3,7 +3,6 @@
 ' The parallel port behind it is a device and is not rebuilt: its bytes are kept in memory here
 ' (porte), and a click on an input channel's box sets or clears that line, as the controller wired
 ' to the port would.
-Imports System.IO
 
 Namespace IO.Digital
     Public Class frmDIO

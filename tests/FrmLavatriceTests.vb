@@ -1,6 +1,3 @@
-Imports Lavatrice
-Imports lanteto.simulationControls
-
 ''' <summary>One test a job of the simulator, through FrmLavatrice as the program runs it.</summary>
 Public Class FrmLavatriceTests
     <Fact>

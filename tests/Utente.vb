@@ -1,6 +1,3 @@
-Imports Lavatrice
-Imports lanteto.simulationControls
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
