@@ -82,7 +82,6 @@ Namespace simulationControls
                 scalati(i) = New PointF((punti(i).X - mXMin) / (mXMax - mXMin) * (Width - 1),
                                         (Height - 1) - (punti(i).Y - mYMin) / (mYMax - mYMin) * (Height - 1))
             Next
-            e.Graphics.SetClip(ClientRectangle)
             e.Graphics.DrawLines(Pens.Red, scalati)
         End Sub
     End Class

@@ -62,8 +62,22 @@ Namespace IO.Digital
 
         Private Sub Casella_Click(ByVal sender As Object, ByVal e As EventArgs)
             Dim n As Integer = sender.Tag
-            porte(n \ 8) = porte(n \ 8) Xor CByte(1 << (n Mod 8))
+            Linea(n) = Not Linea(n)
         End Sub
+
+        ''' <summary>Line n of the port: bit n Mod 8 of port n \ 8.</summary>
+        Private Property Linea(ByVal n As Integer) As Boolean
+            Get
+                Return (porte(n \ 8) And (1 << (n Mod 8))) <> 0
+            End Get
+            Set(ByVal value As Boolean)
+                If value Then
+                    porte(n \ 8) = porte(n \ 8) Or CByte(1 << (n Mod 8))
+                Else
+                    porte(n \ 8) = porte(n \ 8) And Not CByte(1 << (n Mod 8))
+                End If
+            End Set
+        End Property
 
         Public Sub SetBit(ByVal n As Integer)
             StatoCanali(n).Stato = True
@@ -80,22 +94,14 @@ Namespace IO.Digital
         ''' <summary>Writes every output channel's state to its port bit.</summary>
         Public Sub WriteAllOutputs()
             For n As Integer = 0 To caselle.Length - 1
-                If caselle(n) IsNot Nothing AndAlso Not ingresso(n) Then
-                    If StatoCanali(n).Stato Then
-                        porte(n \ 8) = porte(n \ 8) Or CByte(1 << (n Mod 8))
-                    Else
-                        porte(n \ 8) = porte(n \ 8) And Not CByte(1 << (n Mod 8))
-                    End If
-                End If
+                If caselle(n) IsNot Nothing AndAlso Not ingresso(n) Then Linea(n) = StatoCanali(n).Stato
             Next
         End Sub
 
         ''' <summary>Sets every input channel's state from its port bit.</summary>
         Public Sub ReadAllInputs()
             For n As Integer = 0 To caselle.Length - 1
-                If caselle(n) IsNot Nothing AndAlso ingresso(n) Then
-                    StatoCanali(n).Stato = (porte(n \ 8) And (1 << (n Mod 8))) <> 0
-                End If
+                If caselle(n) IsNot Nothing AndAlso ingresso(n) Then StatoCanali(n).Stato = Linea(n)
             Next
         End Sub
 
