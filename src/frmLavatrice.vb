@@ -458,25 +458,25 @@ Public Class FrmLavatrice
     ''' CheckedChanged fires both for the button being cleared and for the one being checked.
     ''' Bottoniera reads the current selection, so calling it twice gives the same bits.
     ''' </summary>
-    Private Sub _Option1_0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdPrelavaggio.CheckedChanged
+    Private Sub rdPrelavaggio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdPrelavaggio.CheckedChanged
 
         Bottoniera()
 
     End Sub
 
-    Private Sub _Option1_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdLavaggio.CheckedChanged
+    Private Sub rdLavaggio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdLavaggio.CheckedChanged
 
         Bottoniera()
 
     End Sub
 
-    Private Sub _Option1_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdRisciacquo.CheckedChanged
+    Private Sub rdRisciacquo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdRisciacquo.CheckedChanged
 
         Bottoniera()
 
     End Sub
 
-    Private Sub _Option1_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdCentrifuga.CheckedChanged
+    Private Sub rdCentrifuga_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdCentrifuga.CheckedChanged
 
         Bottoniera()
 
