@@ -98,7 +98,7 @@ Public Class FrmLavatrice
         ' a single time-stepped integrator.
         Static TPrec, TPuntoSuccessivo As Single
         Static Tempo, DeltaK As Single
-        Static SupEsposta, IncIniziale As Double
+        Static SupEsposta, PortataIngresso As Double
         Static PotenzaTermica, Deltah As Double
         Static DeltaPortate As Double
         ' Simula la dinamica della temperatura dell'acqua con simulazione
@@ -130,7 +130,7 @@ Public Class FrmLavatrice
         If frmDigitalIO.StatoCanali(Lavaggio).Stato Then OpenATot = OpenATot + 1
         If frmDigitalIO.StatoCanali(PreLavaggio).Stato Then OpenATot = OpenATot + 1
 
-        IncIniziale = PortataVaschetta * OpenATot
+        PortataIngresso = PortataVaschetta * OpenATot
 
         ' Calcola il balance di scarico
         If frmDigitalIO.StatoCanali(Scarico).Stato Then
@@ -141,7 +141,7 @@ Public Class FrmLavatrice
 
         ' The net flow decides the direction in Cestello. Example: two inlets open (2*5) with the
         ' drain on (5) gives +5, so the drum fills at speed 5.
-        Deltah = IncIniziale - DeltaPortate
+        Deltah = PortataIngresso - DeltaPortate
         If Deltah = 0 Then
             Cestello.AdvanceStatus(False, False)
         ElseIf Deltah > 0 Then
@@ -171,7 +171,7 @@ Public Class FrmLavatrice
         End If
 
         ' Delta heat loss
-        TempAcqua = (TempAcqua * SupEsposta + TempAmbiente * IncIniziale * DeltaK) / (IncIniziale * DeltaK + SupEsposta)
+        TempAcqua = (TempAcqua * SupEsposta + TempAmbiente * PortataIngresso * DeltaK) / (PortataIngresso * DeltaK + SupEsposta)
         ' DeltaQ energia fornita dal riscaldamento
         TempAcqua = TempAcqua + (DeltaK / Cp / SupEsposta * (TrasmitTermica * (TempAmbiente - TempAcqua) + PotenzaTermica))
         If TempAcqua < 0 Then TempAcqua = 0
