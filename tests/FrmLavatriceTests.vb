@@ -119,7 +119,7 @@ Public Class FrmLavatriceTests
     End Sub
 
     <Fact>
-    Public Sub Motore_ScegliePiccoloEImmagine()
+    Public Sub Motore_MostraLImmagineDiVersoEVelocita()
         Dim frm As New FrmLavatrice
         Dim viste As New List(Of String)
         Dim vista = Function() As String
